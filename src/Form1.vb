@@ -434,17 +434,17 @@ Public Class Form1
             Dim sr As New System.IO.StreamReader(inputFilename)
             Me.Label37.Text = sr.ReadToEnd()
             sr.Close()
+            If Me.Label37.Text = Me.Label36.Text Then
+                'Do Nothing
+            ElseIf Me.Label37.Text > Me.Label36.Text Then
+                Me.Panel2.Visible = True
+            ElseIf Me.Label37.Text < Me.Label36.Text Then
+                MsgBox("You have a beta copy")
+
+            End If
         Catch
             MsgBox("Could not check for updates")
         End Try
-        If Me.Label37.Text = Me.Label36.Text Then
-            'Do Nothing
-        ElseIf Me.Label37.Text > Me.Label36.Text Then
-            Me.Panel2.Visible = True
-        ElseIf Me.Label37.Text < Me.Label36.Text Then
-            MsgBox("You have a beta copy")
-
-        End If
 
         Try
             Dim MyDefDate, MyDefList As String

@@ -1,0 +1,4 @@
+Partial Class Form2
+    Inherits Form3
+
+End Class

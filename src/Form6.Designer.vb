@@ -1,0 +1,4 @@
+Partial Class Form6
+    Inherits Form3
+
+End Class

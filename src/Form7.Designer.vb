@@ -1,0 +1,4 @@
+Partial Class Form7
+    Inherits Form3
+
+End Class
