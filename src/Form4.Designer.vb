@@ -65,7 +65,7 @@ Partial Class Form4
         'Form4
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-        Me.ClientSize = New System.Drawing.Size(288, 120)
+        Me.ClientSize = New System.Drawing.Size(288, 136)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.TextBox2)
         Me.Controls.Add(Me.TextBox1)

@@ -54,7 +54,7 @@ Partial Class Form8
         'Form8
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-        Me.ClientSize = New System.Drawing.Size(288, 120)
+        Me.ClientSize = New System.Drawing.Size(288, 136)
         Me.ControlBox = False
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)

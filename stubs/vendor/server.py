@@ -2,7 +2,7 @@
 
 Serves the files beside it by the path of the requested URL, whatever host it names,
 and refuses every key sent to activate.php, as a licence server stand-in must.
-Prints the port it listens on (127.0.0.1; argument 1, or any free port), then serves.
+Prints the port it listens on (127.0.0.1; argument 1, or any free port) and its process id, then serves.
 """
 import os
 import sys
@@ -33,5 +33,5 @@ class Vendor(BaseHTTPRequestHandler):
 
 if __name__ == "__main__":
     server = ThreadingHTTPServer(("127.0.0.1", int(sys.argv[1]) if len(sys.argv) > 1 else 0), Vendor)
-    print(server.server_address[1], flush=True)
+    print(server.server_address[1], os.getpid(), flush=True)
     server.serve_forever()
