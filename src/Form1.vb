@@ -39,6 +39,8 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        'Page 1 holds its saved text before Timer5 first saves it
+        Me.TextBox2.Text = GetSetting("SybeNo", "Sv2", "Text1", "")
         Me.TextBox7.Text = GetSetting("SybeNo", "Sv2", "Setup", "")
         Me.TextBox10.Text = GetSetting("SybeNo", "Sv2", "Demo", "")
         Me.TextBox8.Text = CStr(CDate(Today))

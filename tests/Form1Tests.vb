@@ -30,6 +30,20 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub PageOneKeepsItsTextAtTheNextStart()
+        Main.TextBox2.Text = "note one"
+        Click(Main, "Timer5_Tick")
+        Main.Dispose()
+        Using later As New Form1
+            Started(later)
+            later.Timer6.Stop()
+            Click(later, "Timer5_Tick")
+            Opened(Sub() Click(later, "Timer6_Tick"))
+            Assert.Equal({"note one", "note one"}, {Setting("Text1"), later.TextBox2.Text})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ProgramsStartByIconAndCaption()
         File.Delete("launched.log")
         For Each handler In {"PictureBox4_Click", "Label12_Click", "PictureBox7_Click", "Label16_Click", "PictureBox6_Click",
