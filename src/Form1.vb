@@ -210,8 +210,8 @@ Public Class Form1
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         Dim Rnd As New Random()
         Dim Num As Integer
-        Num = Rnd.Next(0, 2)
-        Me.Label31.Text = "0" & CStr(Rnd.Next(0, 2))
+        Num = Rnd.Next(0, 3)
+        Me.Label31.Text = "0" & CStr(Rnd.Next(0, 3))
 
     End Sub
 

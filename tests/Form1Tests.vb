@@ -94,7 +94,7 @@ Public Class Form1Tests
         Assert.Equal({"Trusted", "Checking website status"}, {Main.Label30.Text, Main.Label29.Text})
 
         Click(Main, "Timer3_Tick")
-        Assert.Contains(Main.Label31.Text, {"00", "01"})
+        Assert.Contains(Main.Label31.Text, {"00", "01", "02"})
 
         Dim bars = {Main.PictureBox1, Main.PictureBox16, Main.PictureBox17, Main.PictureBox18, Main.PictureBox19}
         Dim shown As New List(Of Integer)
