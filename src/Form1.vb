@@ -410,14 +410,14 @@ Public Class Form1
             Dim sr As New System.IO.StreamReader(inputFilename)
             Me.TextBox2.Text = sr.ReadToEnd()
             sr.Close()
+            If Val(Me.Label37.Text) > Val(Me.Label36.Text) Then
+                Me.TextBox2.Text = "A new version is online. We suggest you update your copy of Spotlight V2."
+                Me.Panel2.Visible = True
+            End If
         Catch
             MsgBox("No Updates Found")
 
         End Try
-        If Me.Label37.Text > Me.Label36.Text Then
-            Me.TextBox2.Text = "A new version is online. We suggest you update your copy of Spotlight V2."
-            Me.Panel2.Visible = True
-        End If
     End Sub
 
     Private Sub Timer6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer6.Tick
@@ -436,11 +436,11 @@ Public Class Form1
             Dim sr As New System.IO.StreamReader(inputFilename)
             Me.Label37.Text = sr.ReadToEnd()
             sr.Close()
-            If Me.Label37.Text = Me.Label36.Text Then
+            If Val(Me.Label37.Text) = Val(Me.Label36.Text) Then
                 'Do Nothing
-            ElseIf Me.Label37.Text > Me.Label36.Text Then
+            ElseIf Val(Me.Label37.Text) > Val(Me.Label36.Text) Then
                 Me.Panel2.Visible = True
-            ElseIf Me.Label37.Text < Me.Label36.Text Then
+            ElseIf Val(Me.Label37.Text) < Val(Me.Label36.Text) Then
                 MsgBox("You have a beta copy")
 
             End If

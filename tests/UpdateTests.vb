@@ -23,7 +23,7 @@ Public Class UpdateTests
         Assert.Empty(Opened(Sub() Click(Main, "Timer6_Tick")))
         Assert.True(Main.Panel2.Visible)
 
-        SaveSettings("Version", "3.0")
+        SaveSettings("Version", "10.0")
         Assert.Equal({"You have a beta copy"}, Opened(Sub() Click(Main, "Timer6_Tick")))
     End Sub
 
@@ -51,9 +51,14 @@ Public Class UpdateTests
 
         Main.Label36.Text = "1.0"
         Main.Label37.Text = "2.0"
+        Main.TextBox2.Text = "my note"
         Using off As New NoVendor
             Assert.Equal({"No Updates Found"}, Opened(Sub() Click(Main, "Label42_Click")))
         End Using
+        Assert.Equal("my note", Main.TextBox2.Text)
+        Assert.False(Main.Panel2.Visible)
+
+        Click(Main, "Label42_Click")
         Assert.Equal("A new version is online. We suggest you update your copy of Spotlight V2.", Main.TextBox2.Text)
         Assert.True(Main.Panel2.Visible)
     End Sub
