@@ -342,43 +342,43 @@ Public Class Form1
     End Sub
 
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
-        Dim caShell As Object = Shell("Trillian/trillian.exe", AppWinStyle.NormalFocus, False)
+        Shell("Trillian/trillian.exe", AppWinStyle.NormalFocus, False)
     End Sub
 
     Private Sub Label12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label12.Click
-        Dim caShell As Object = Shell("Trillian/trillian.exe", AppWinStyle.NormalFocus, False)
+        Shell("Trillian/trillian.exe", AppWinStyle.NormalFocus, False)
     End Sub
 
     Private Sub Label16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label16.Click
-        Dim caShell As Object = Shell("Thunderbird/thunderbird.exe", AppWinStyle.NormalFocus, False)
+        Shell("Thunderbird/thunderbird.exe", AppWinStyle.NormalFocus, False)
     End Sub
 
     Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click
-        Dim caShell As Object = Shell("Thunderbird/thunderbird.exe", AppWinStyle.NormalFocus, False)
+        Shell("Thunderbird/thunderbird.exe", AppWinStyle.NormalFocus, False)
     End Sub
 
     Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
-        Dim caShell As Object = Shell("Netscape\Netscape Browser\netscape.exe", AppWinStyle.NormalFocus, False)
+        Shell("Netscape\Netscape Browser\netscape.exe", AppWinStyle.NormalFocus, False)
     End Sub
 
     Private Sub Label15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label15.Click
-        Dim caShell As Object = Shell("Netscape\Netscape Browser\netscape.exe", AppWinStyle.NormalFocus, False)
+        Shell("Netscape\Netscape Browser\netscape.exe", AppWinStyle.NormalFocus, False)
     End Sub
 
     Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
-        Dim caShell As Object = Shell("Quicktime\QuickTimePlayer.exe", AppWinStyle.NormalFocus, False)
+        Shell("Quicktime\QuickTimePlayer.exe", AppWinStyle.NormalFocus, False)
     End Sub
 
     Private Sub Label13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label13.Click
-        Dim caShell As Object = Shell("Quicktime\QuickTimePlayer.exe", AppWinStyle.NormalFocus, False)
+        Shell("Quicktime\QuickTimePlayer.exe", AppWinStyle.NormalFocus, False)
     End Sub
 
     Private Sub Label14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label14.Click
-        Dim caShell As Object = Shell("Office\foroffice.exe", AppWinStyle.NormalFocus, False)
+        Shell("Office\foroffice.exe", AppWinStyle.NormalFocus, False)
     End Sub
 
     Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
-        Dim caShell As Object = Shell("Office\foroffice.exe", AppWinStyle.NormalFocus, False)
+        Shell("Office\foroffice.exe", AppWinStyle.NormalFocus, False)
     End Sub
 
     Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
