@@ -209,8 +209,6 @@ Public Class Form1
 
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         Dim Rnd As New Random()
-        Dim Num As Integer
-        Num = Rnd.Next(0, 3)
         Me.Label31.Text = "0" & CStr(Rnd.Next(0, 3))
 
     End Sub
@@ -310,7 +308,7 @@ Public Class Form1
         Me.PictureBox13.BorderStyle = BorderStyle.None
         Me.PictureBox14.BorderStyle = BorderStyle.None
         Me.PictureBox15.BorderStyle = BorderStyle.None
-        Me.TextBox6.Text = CStr(1)
+        Me.TextBox6.Text = "1"
 
     End Sub
 
@@ -320,7 +318,7 @@ Public Class Form1
         Me.PictureBox12.BorderStyle = BorderStyle.None
         Me.PictureBox14.BorderStyle = BorderStyle.None
         Me.PictureBox15.BorderStyle = BorderStyle.None
-        Me.TextBox6.Text = CStr(2)
+        Me.TextBox6.Text = "2"
     End Sub
 
     Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox14.Click
@@ -329,7 +327,7 @@ Public Class Form1
         Me.PictureBox13.BorderStyle = BorderStyle.None
         Me.PictureBox12.BorderStyle = BorderStyle.None
         Me.PictureBox15.BorderStyle = BorderStyle.None
-        Me.TextBox6.Text = CStr(3)
+        Me.TextBox6.Text = "3"
     End Sub
 
     Private Sub PictureBox15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox15.Click
@@ -338,7 +336,7 @@ Public Class Form1
         Me.PictureBox13.BorderStyle = BorderStyle.None
         Me.PictureBox14.BorderStyle = BorderStyle.None
         Me.PictureBox12.BorderStyle = BorderStyle.None
-        Me.TextBox6.Text = CStr(4)
+        Me.TextBox6.Text = "4"
     End Sub
 
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
