@@ -34,6 +34,7 @@ Public Class Form1
         SaveSetting("SybeNo", "Sv2", "Zip", Me.TextBox3.Text)
         Dim Form2 As New Form2
         Form2.ShowDialog(Me)
+        Form2.Dispose()
     End Sub
 
 
@@ -50,6 +51,7 @@ Public Class Form1
         If Me.TextBox7.Text = "Good" Then
             Dim Form5 As New Form5
             Form5.ShowDialog(Me)
+            Form5.Dispose()
             Me.Timer6.Enabled = True
             Me.Label33.Text = "Welcome " & GetSetting("SybeNo", "Sv2", "Name", "")
 
@@ -57,6 +59,7 @@ Public Class Form1
             Me.Visible = False
             Dim Form4 As New Form4
             Form4.ShowDialog(Me)
+            Form4.Dispose()
         End If
 
 
@@ -126,6 +129,7 @@ Public Class Form1
             Me.Opacity = 0
             Dim Form8 As New Form8
             Form8.ShowDialog(Me)
+            Form8.Dispose()
         ElseIf Me.TextBox10.Text = "Full" Then
             Me.TextBox10.Text = "Full"
             SaveSetting("SybeNo", "Sv2", "Demo", Me.TextBox10.Text)
@@ -137,6 +141,7 @@ Public Class Form1
         SaveSetting("SybeNo", "Sv2", "QIA", Me.TextBox1.Text)
         Dim Form3 As New Form3
         Form3.ShowDialog(Me)
+        Form3.Dispose()
     End Sub
 
     Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.Click
@@ -167,6 +172,7 @@ Public Class Form1
         SaveSetting("SybeNo", "Sv2", "QIA", Me.TextBox1.Text)
         Dim Form3 As New Form3
         Form3.ShowDialog(Me)
+        Form3.Dispose()
     End Sub
 
     Private Sub Label23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label23.Click
@@ -174,6 +180,7 @@ Public Class Form1
         SaveSetting("SybeNo", "Sv2", "QIA", Me.TextBox1.Text)
         Dim Form3 As New Form3
         Form3.ShowDialog(Me)
+        Form3.Dispose()
     End Sub
 
     Private Sub Label24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label24.Click
@@ -181,6 +188,7 @@ Public Class Form1
         SaveSetting("SybeNo", "Sv2", "QIA", Me.TextBox1.Text)
         Dim Form3 As New Form3
         Form3.ShowDialog(Me)
+        Form3.Dispose()
     End Sub
 
     Private Sub Label25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label25.Click
@@ -188,6 +196,7 @@ Public Class Form1
         SaveSetting("SybeNo", "Sv2", "QIA", Me.TextBox1.Text)
         Dim Form3 As New Form3
         Form3.ShowDialog(Me)
+        Form3.Dispose()
     End Sub
 
     Private Sub Label26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label26.Click
@@ -195,6 +204,7 @@ Public Class Form1
         SaveSetting("SybeNo", "Sv2", "QIA", Me.TextBox1.Text)
         Dim Form3 As New Form3
         Form3.ShowDialog(Me)
+        Form3.Dispose()
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
@@ -384,6 +394,7 @@ Public Class Form1
         SaveSetting("SybeNo", "Sv2", "QIA", Me.TextBox1.Text)
         Dim Form3 As New Form3
         Form3.ShowDialog(Me)
+        Form3.Dispose()
     End Sub
 
     Private Sub Label17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label17.Click
@@ -391,12 +402,14 @@ Public Class Form1
         SaveSetting("SybeNo", "Sv2", "QIA", Me.TextBox1.Text)
         Dim Form3 As New Form3
         Form3.ShowDialog(Me)
+        Form3.Dispose()
     End Sub
 
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         SaveSetting("SybeNo", "Sv2", "Search", Me.TextBox1.Text)
         Dim Form6 As New Form6
         Form6.ShowDialog(Me)
+        Form6.Dispose()
     End Sub
 
     Private Sub Label42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label42.Click
@@ -474,6 +487,7 @@ Public Class Form1
             SaveSetting("SybeNo", "Sv2", "QIA", Me.TextBox1.Text)
             Dim Form3 As New Form3
             Form3.ShowDialog(Me)
+            Form3.Dispose()
         End If
     End Sub
 
@@ -484,6 +498,7 @@ Public Class Form1
 
         Dim Form3 As New Form3
         Form3.ShowDialog(Me)
+        Form3.Dispose()
 
     End Sub
 
@@ -495,6 +510,7 @@ Public Class Form1
         SaveSetting("SybeNo", "Sv2", "Movie", Me.TextBox3.Text)
         Dim Form7 As New Form7
         Form7.ShowDialog(Me)
+        Form7.Dispose()
     End Sub
 
     Private Sub NotifyIcon1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseDown

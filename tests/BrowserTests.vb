@@ -22,7 +22,9 @@ Public Class BrowserTests
 
     <Fact>
     Public Sub HelpOpensTheSupportPage()
-        Dim seen = Opened(Sub() Click(Main, "PictureBox9_Click"))
+        Dim help As Form = Nothing
+        Dim seen = Opened(Sub() Click(Main, "PictureBox9_Click"), Sub(dialog) help = dialog)
+        Assert.True(help.IsDisposed)
         seen.AddRange(Opened(Sub() Click(Main, "Label17_Click")))
         Assert.Equal({"www.vendor.example/supportsv2.htm", "www.vendor.example/supportsv2.htm"}, seen)
     End Sub

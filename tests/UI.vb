@@ -36,14 +36,12 @@ Module UI
     Function Opened(action As Action, Optional answer As Action(Of Form) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
         Dim handled As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
-        Dim dialogs As New List(Of Form)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
                 For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     If Not dialog.Modal OrElse Not dialog.Visible OrElse handled.Contains(dialog) Then Continue For
                     handled.Add(dialog)
-                    dialogs.Add(dialog)
                     Dim message As FieldInfo = dialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                     seen.Add(If(message Is Nothing, dialog.Text, CStr(message.GetValue(dialog))))
                     If answer IsNot Nothing Then answer(dialog)
@@ -55,9 +53,6 @@ Module UI
             action()
         Finally
             timer.Dispose()
-            'Left to the finalizer, a closed browser window is shut down on Mono's finalizer thread, which can
-            'race the next window's browser (its Navigate then throws): dispose them here, as they close
-            dialogs.ForEach(Sub(dialog) dialog.Dispose())
         End Try
         Return seen
     End Function
